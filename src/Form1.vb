@@ -3,8 +3,8 @@ Public Class Form1
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
         Dim i As Integer = Nothing
         Dim sum As Integer = 0
-        ' Any other case, including no device chosen, is priced 16000.
-        If rdbFlyer.Checked Then i = 27000 Else If rdbDesire.Checked Then i = 15000 Else If rdbIPhone4.Checked Then i = 22000 Else i = 16000
+        ' No device chosen adds nothing.
+        If rdbFlyer.Checked Then i = 27000 Else If rdbDesire.Checked Then i = 15000 Else If rdbIPhone4.Checked Then i = 22000 Else If rdbIpad2.Checked Then i = 16000 Else i = 0
         sum = i
         If chkHtcGlv.Checked Then sum += 690
         If chkHtcBat.Checked Then sum += 1290

@@ -33,8 +33,10 @@ Public Class Form1Tests
     End Sub
 
     <Fact>
-    Public Sub PricesEachDeviceAndNoDeviceAs16000()
-        Assert.Equal("合計金額 :  16000元", PressOK())
+    Public Sub PricesEachDeviceAndNoDeviceAsNothing()
+        Find(Of CheckBox)("chkHtcGlv").Checked = True
+        Assert.Equal("合計金額 :  690元", PressOK())
+        Find(Of CheckBox)("chkHtcGlv").Checked = False
         For Each device In {("rdbFlyer", 27000), ("rdbDesire", 15000), ("rdbIPhone4", 22000), ("rdbIpad2", 16000)}
             Find(Of RadioButton)(device.Item1).Checked = True
             Assert.Equal("合計金額 :  " & device.Item2 & "元", PressOK())
