@@ -1,11 +1,9 @@
 Public Class Form1
 
     Private Sub btnOK_Click(ByVal sender As System.Object, ByVal e As System.EventArgs) Handles btnOK.Click
-        Dim i As Integer = Nothing
         Dim sum As Integer = 0
         ' No device chosen adds nothing.
-        If rdbFlyer.Checked Then i = 27000 Else If rdbDesire.Checked Then i = 15000 Else If rdbIPhone4.Checked Then i = 22000 Else If rdbIpad2.Checked Then i = 16000 Else i = 0
-        sum = i
+        If rdbFlyer.Checked Then sum = 27000 Else If rdbDesire.Checked Then sum = 15000 Else If rdbIPhone4.Checked Then sum = 22000 Else If rdbIpad2.Checked Then sum = 16000 Else sum = 0
         If chkHtcGlv.Checked Then sum += 690
         If chkHtcBat.Checked Then sum += 1290
         sum += IIf(chkAplUSB.Checked, 690, 0)
